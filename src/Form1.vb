@@ -38,7 +38,7 @@ Public Class Form1
     End Sub
 
     Private Sub btnPass_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPass.Click
-        ' cardsLeft stays Nothing until the first New Game.
+        ' cardsLeft is Nothing before the first New Game and after a round has ended.
         If cardsLeft Is Nothing Then Exit Sub
         Dim cpuDone As Boolean = False
         While cpuDone = False
@@ -121,7 +121,9 @@ Public Class Form1
         Next
         ReDim Preserve cardsLeft(cardsLeft.Length - 2)
         myCard = hand(hand.Length - 1)
-        If showCard = True Then
+        If hand.Length > 7 Then
+            ' There are seven picture boxes a hand, so a later card counts but is not shown.
+        ElseIf showCard = True Then
             playerImage(hand.Length - 1).Image = My.Resources.ResourceManager.GetObject(myCard)
             playerImage(hand.Length - 1).Visible = True
         Else
@@ -173,11 +175,13 @@ Public Class Form1
     End Function
 
     Private Sub showCpuImages()
-        For i = 0 To cpuCards.Length - 2
+        For i = 0 To Math.Min(cpuCards.Length - 2, 6)
             cpuImage(i).Image = My.Resources.ResourceManager.GetObject(cpuCards(i))
         Next
         cpuTotal = getTotal(cpuCards)
         txtAIScore.Text = cpuTotal
+        ' Showing the computer's cards ends the round: Hit Me! and I Pass wait for a New Game.
+        cardsLeft = Nothing
     End Sub
 
     ''' <summary>

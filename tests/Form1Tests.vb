@@ -1,6 +1,6 @@
 'Plays the real Form1 through its buttons; a timer closes each message box and keeps its text.
 'Cards: n has rank Ceiling(n / 4), so 1 is an ace, 5 a king, 13 a jack, 21 a 9, 25 an 8, 29 a 7,
-'33 a 6, 37 a 5, 45 a 3 and 49 a 2. A hand ends in an empty slot, 0 here.
+'33 a 6, 37 a 5, 41 a 4, 45 a 3 and 49 a 2. A hand ends in an empty slot, 0 here.
 Public Class Form1Tests
     Implements IDisposable
 
@@ -89,9 +89,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub HitMeAddsTheCardAndTheComputerTakesAtMostOne()
         Press("btnDeal")
-        Lay({49, 45, 0}, {49, 45, 0}, 37)
+        Lay({1, 2, 3, 4, 49, 50, 51, 0}, {49, 45, 0}, 37)
         Press("btnHit")
-        Assert.Equal("10", Shown("txtYourScore"))
+        Assert.Equal("15", Shown("txtYourScore"))
         Assert.Equal(4, Field("cpuCards").Length)
         Assert.Empty(messages)
     End Sub
@@ -135,6 +135,8 @@ Public Class Form1Tests
         Press("btnDeal")
         Lay({5, 9, 0}, {5, 9, 0}, 13)
         Press("btnHit")
+        Press("btnHit")
+        Press("btnPass")
         Assert.Equal({PlayerOver}, messages)
         Assert.Equal({"1", "0", "20"}, {Shown("txtCpuWon"), Shown("txtPlayerWon"), Shown("txtAIScore")})
         Assert.Equal(3, Field("cpuCards").Length)
@@ -156,6 +158,7 @@ Public Class Form1Tests
             Press("btnDeal")
             Lay(player, {5, 21, 0}, 49)
             Press("btnPass")
+            Press("btnPass")
         Next
         Assert.Equal({Won, Lost, Tied}, messages)
         Assert.Equal({"1", "1"}, {Shown("txtCpuWon"), Shown("txtPlayerWon")})
@@ -164,9 +167,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub ComputerDrawsAtFourteenOrLessAndStandsAbove()
         Press("btnDeal")
-        Lay({5, 9, 0}, {25, 33, 0}, 49)
+        Lay({5, 9, 0}, {49, 50, 51, 52, 1, 2, 41, 0}, 49)
         Press("btnPass")
-        Assert.Equal({"16", "4"}, {Shown("txtAIScore"), CStr(Field("cpuCards").Length)})
+        Assert.Equal({"16", "9"}, {Shown("txtAIScore"), CStr(Field("cpuCards").Length)})
         Press("btnDeal")
         Lay({5, 9, 0}, {25, 29, 0}, 49)
         Press("btnPass")
